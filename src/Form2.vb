@@ -51,17 +51,25 @@ Public Class Form2
 
         Dim everything As String = My.Computer.FileSystem.ReadAllText(MyFileContent)
         Dim lines() As String = everything.Split(Environment.NewLine)
+        ' Leaves only Name and Freq. TGID visible.
+        DataGridView1.Columns(0).Visible = False
+        DataGridView1.Columns(1).Visible = False
+        DataGridView1.Columns(4).Visible = False
+        DataGridView1.Columns(5).Visible = False
+        DataGridView1.Columns(6).Visible = False
+        DataGridView1.Columns(7).Visible = False
+        DataGridView1.Columns(8).Visible = False
         For Each line As String In lines
             DataGridView1.Rows.Add(Split(line, ","))
         Next
         Dim DowngradePrio1N0 As Integer = "1"
         While DowngradePrio1N0 <> "0"
-            For Each row As DataGridViewRow In DataGridView1.Rows
+            For Each row As DataGridViewRow In DataGridView1.Rows.Cast(Of DataGridViewRow).ToList
 
 
                 ' Keeps only rows with "1" in column 5 or column 8 and a column 3 value above "0".
-                ' Rows are removed during the pass, so passes repeat until the last row visited
-                ' sets the flag back to "0".
+                ' The pass walks a copy of the rows, so removing one skips none; a pass repeats
+                ' only while the last row visited was removed.
                 If Not (row.Cells(5).Value = "1" Or row.Cells(8).Value = "1") Or row.Cells(3).Value <= "0" Then
                     DataGridView1.Rows.Remove(row)
                     DowngradePrio1N0 = "1"
@@ -78,14 +86,6 @@ Public Class Form2
 
         End While
 
-        ' Leaves only Name and Freq. TGID visible.
-        DataGridView1.Columns(0).Visible = False
-        DataGridView1.Columns(1).Visible = False
-        DataGridView1.Columns(4).Visible = False
-        DataGridView1.Columns(5).Visible = False
-        DataGridView1.Columns(6).Visible = False
-        DataGridView1.Columns(7).Visible = False
-        DataGridView1.Columns(8).Visible = False
         DataGridView1.Visible = True
 
     End Function

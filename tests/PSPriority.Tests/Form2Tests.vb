@@ -47,13 +47,12 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub CopyFreqCopiesTheShownValueOfTheRightClickedRow()
-        For Each expected In {"12345", "154.5600"}
-            Dim row = If(expected = "12345", 1, 0)
-            Dim mouse As New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)
-            GetType(DataGridView).GetMethod("OnCellMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form.DataGridView1, {New DataGridViewCellMouseEventArgs(2, row, 0, 0, mouse)})
+        For Each row In {1, 0}
+            Dim rightClick As New DataGridViewCellMouseEventArgs(2, row, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+            GetType(DataGridView).GetMethod("OnCellMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form.DataGridView1, {rightClick})
             Assert.Equal(row, Form.DataGridView1.CurrentRow.Index)
             Form.MnuCopy.PerformClick()
-            Assert.Equal(expected, Clipboard.GetText)
+            Assert.Equal({"154.5600", "12345"}(row), Clipboard.GetText)
         Next
     End Sub
 

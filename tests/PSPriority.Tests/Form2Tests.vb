@@ -15,8 +15,8 @@ Public Class Form2Tests
     End Sub
 
     Public Sub New()
-        WriteDatabase("1,C,Fire,1545600,0,1,0,0,0", "2,C,Weather,1624000,0,0,0,0,0", "3,C,Marine,1568000,1,0,1,1,0",
-                      "4,T,Police,12345,0,0,0,0,1", "5,C,Unset,0,0,1,0,0,1")
+        WriteDatabase("5,C,Unset,0,0,1,0,0,1", "1,C,Fire,1545600,0,1,0,0,0", "2,C,Weather,1624000,0,0,0,0,0",
+                      "3,C,Marine,1568000,1,0,1,1,0", "4,T,Police,12345,0,0,0,0,1")
         Form.Show()
     End Sub
 

@@ -31,6 +31,9 @@ Public Class Form2
         Else
             MsgBox("Could not get ProScan installation info from registry")
         End If
+        regKey?.Close()
+        regKey2?.Close()
+        regKey64.Close()
         'get database location from config file
         If Not IO.File.Exists(ConnectionString & "\ProScan.cfg") Then
             MsgBox("Install path from registry does not contain proscan.cfg " & ConnectionString)

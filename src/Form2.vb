@@ -130,8 +130,8 @@ Public Class Form2
         End If
     End Sub
     Private Sub DataGridView1_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDown
-        If (e.Button = MouseButtons.Right) Then
-            ' Moves the current cell to the clicked row so the context menu acts on it.
+        If (e.Button = MouseButtons.Right) And e.RowIndex >= 0 And e.ColumnIndex >= 0 Then
+            ' Moves the current cell to the clicked row so the context menu acts on it; a header click leaves it.
             DataGridView1.CurrentCell = DataGridView1(e.ColumnIndex, e.RowIndex)
         End If
     End Sub

@@ -54,6 +54,10 @@ Public Class Form2Tests
             Form.MnuCopy.PerformClick()
             Assert.Equal({"154.5600", "12345"}(row), Clipboard.GetText)
         Next
+        Dim headerClick As New DataGridViewCellMouseEventArgs(2, -1, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+        ' Mono's grid raises no CellMouseDown for headers, so the handler gets the header click as .NET raises it.
+        GetType(Form2).GetMethod("DataGridView1_CellMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form, {Form.DataGridView1, headerClick})
+        Assert.Equal(0, Form.DataGridView1.CurrentRow.Index)
     End Sub
 
     <Fact>

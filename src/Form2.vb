@@ -138,6 +138,7 @@ Public Class Form2
     Private Sub MnuSearch_Click(sender As Object, e As EventArgs) Handles MnuSearch.Click
 
         Dim CurrentRow As Integer
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         CurrentRow = DataGridView1.CurrentRow.Index
         Dim radioreference As String = "https://www.radioreference.com/apps/db/?action=isf&freq="
         Dim suffix As String = "&stid%5B%5D=10001&tone=&coid=1"
@@ -159,6 +160,7 @@ Public Class Form2
 
     Private Sub MnuCopy_Click(sender As Object, e As EventArgs) Handles MnuCopy.Click
         Dim CurrentRow As Integer
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         CurrentRow = DataGridView1.CurrentRow.Index
         Dim CopyString = ""
         ' Copies the displayed form, not the raw digits.

@@ -58,6 +58,11 @@ Public Class Form2Tests
         ' Mono's grid raises no CellMouseDown for headers, so the handler gets the header click as .NET raises it.
         GetType(Form2).GetMethod("DataGridView1_CellMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form, {Form.DataGridView1, headerClick})
         Assert.Equal(0, Form.DataGridView1.CurrentRow.Index)
+        ' A Refresh that finds no priority rows leaves the grid empty under the menu.
+        Form.DataGridView1.Rows.Clear()
+        Form.MnuCopy.PerformClick()
+        Form.MnuSearch.PerformClick()
+        Assert.Equal("154.5600", Clipboard.GetText)
     End Sub
 
     <Fact>

@@ -10,8 +10,8 @@ Public Class Form2
         Close()
     End Sub
     Public Function LoadList()
-        Dim ConnectionString As String
-        Dim MyFileContent As String
+        Dim InstallLocation As String
+        Dim DatabasePath As String
         DataGridView1.Rows.Clear()
         ' With no placeholder row, Rows.Count and the removal loop see only data rows.
         DataGridView1.AllowUserToAddRows = False
@@ -25,9 +25,9 @@ Public Class Form2
         regKey = regKey64.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\Proscan_is1")
         regKey2 = regKey64.OpenSubKey("SOFTWARE\wow6432node\Microsoft\Windows\CurrentVersion\Uninstall\Proscan_is1")
         If Not (regKey Is Nothing) Then
-            ConnectionString = regKey.GetValue("InstallLocation").ToString
+            InstallLocation = regKey.GetValue("InstallLocation").ToString
         ElseIf Not (regKey2 Is Nothing) Then
-            ConnectionString = regKey2.GetValue("InstallLocation").ToString
+            InstallLocation = regKey2.GetValue("InstallLocation").ToString
         Else
             MsgBox("Could not get ProScan installation info from registry")
         End If
@@ -35,24 +35,24 @@ Public Class Form2
         regKey2?.Close()
         regKey64.Close()
         'get database location from config file
-        If Not IO.File.Exists(ConnectionString & "\ProScan.cfg") Then
-            MsgBox("Install path from registry does not contain proscan.cfg " & ConnectionString)
+        If Not IO.File.Exists(InstallLocation & "\ProScan.cfg") Then
+            MsgBox("Install path from registry does not contain proscan.cfg " & InstallLocation)
             End
         End If
         Dim Linetoread As String = "[DB FILE NAME]="
-        For Each line As String In IO.File.ReadLines(ConnectionString & "\ProScan.cfg")
+        For Each line As String In IO.File.ReadLines(InstallLocation & "\ProScan.cfg")
             If line.Contains(Linetoread) Then
                 ' 15 is the length of "[DB FILE NAME]=", so the key must start the line.
-                MyFileContent = line.Remove(0, 15)
+                DatabasePath = line.Remove(0, 15)
                 Exit For
             End If
         Next
-        If Not IO.File.Exists(MyFileContent) Then
-            MsgBox("Database cant be found: " & MyFileContent)
+        If Not IO.File.Exists(DatabasePath) Then
+            MsgBox("Database cant be found: " & DatabasePath)
             End
         End If
 
-        Dim everything As String = My.Computer.FileSystem.ReadAllText(MyFileContent)
+        Dim everything As String = My.Computer.FileSystem.ReadAllText(DatabasePath)
         Dim lines() As String = everything.Split(Environment.NewLine)
         ' Leaves only Name and Freq. TGID visible.
         DataGridView1.Columns(0).Visible = False

@@ -42,8 +42,8 @@ Public Class Form2
         Dim Linetoread As String = "[DB FILE NAME]="
         For Each line As String In IO.File.ReadLines(InstallLocation & "\ProScan.cfg")
             If line.Contains(Linetoread) Then
-                ' 15 is the length of "[DB FILE NAME]=", so the key must start the line.
-                DatabasePath = line.Remove(0, 15)
+                ' The key must start the line.
+                DatabasePath = line.Remove(0, Linetoread.Length)
                 Exit For
             End If
         Next

@@ -65,8 +65,8 @@ Public Class Form2
         For Each line As String In lines
             DataGridView1.Rows.Add(Split(line, ","))
         Next
-        Dim DowngradePrio1N0 As Integer = "1"
-        While DowngradePrio1N0 <> "0"
+        Dim LastRowRemoved As Integer = 1
+        While LastRowRemoved <> 0
             For Each row As DataGridViewRow In DataGridView1.Rows.Cast(Of DataGridViewRow).ToList
 
 
@@ -75,14 +75,14 @@ Public Class Form2
                 ' only while the last row visited was removed.
                 If Not (row.Cells(5).Value = "1" Or row.Cells(8).Value = "1") Or row.Cells(3).Value <= "0" Then
                     DataGridView1.Rows.Remove(row)
-                    DowngradePrio1N0 = "1"
+                    LastRowRemoved = 1
                 Else
-                    DowngradePrio1N0 = "0"
+                    LastRowRemoved = 0
                 End If
             Next
 
             ' Returns before the grid is made visible.
-            If DataGridView1.Rows.Count = "0" Then
+            If DataGridView1.Rows.Count = 0 Then
                 MsgBox("You do not have any priority frequencies")
                 Exit Function
             End If
